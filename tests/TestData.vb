@@ -34,3 +34,23 @@ Friend Module TestData
         Return form
     End Function
 End Module
+
+'メッセージボックスを待たずに閉じます。
+Friend Module Dialogs
+
+    'action の間に開いたメッセージボックス (N3Main 以外のフォーム) を閉じて、その数を返します
+    Friend Function CloseDialogs(ByVal action As Action) As Integer
+        Dim closed As Integer = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot N3Main).ToList()
+                                           dialog.Close()
+                                           closed += 1
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return closed
+    End Function
+End Module

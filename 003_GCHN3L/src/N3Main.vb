@@ -137,8 +137,113 @@ Public Class N3Main
     Friend WithEvents Numbers3BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Numbers3TableAdapter As GCHN3L.Numbers3DataSetTableAdapters.Numbers3TableAdapter
 
+    Private ReadOnly ana As New Analynum
+
+    '全抽選の数字 0-9 の出現回数 (Frq) と、出現回数順の数字 (順位 0=A … 9=J)
+    Private frq(9) As Integer
+    Private rank() As Integer = RankDigits(frq)
+
     Private Sub N3Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'データベースから抽選結果を読み込みます
         Me.Numbers3TableAdapter.Fill(Me.Numbers3DataSet.Numbers3)
+        ShowDraws()
+    End Sub
+
+    '数字の文字列を各桁の数に分けます
+    Private Shared Function Digits(ByVal num As String) As Integer()
+        Return num.Select(Function(c) CInt(Val(c))).ToArray()
+    End Function
+
+    '出現回数の多い順 (同じ回数なら小さい数字が先) に数字 0-9 を並べます
+    Private Shared Function RankDigits(ByVal counts() As Integer) As Integer()
+        Return Enumerable.Range(0, 10).OrderByDescending(Function(d) counts(d)).ThenBy(Function(d) d).ToArray()
+    End Function
+
+    '奇数 : 偶数 の表示です
+    Private Function OddEvenText(ByVal num As String) As String
+        Dim odd As Integer = ana.Odd_Even(num)
+        Return odd & " : " & (3 - odd)
+    End Function
+
+    '抽選結果を履歴、数字ランキング、ランク履歴に表示します (新しい回が上)
+    Private Sub ShowDraws()
+        Dim draws() As DataRow = Me.Numbers3DataSet.Numbers3.Select("", "TIMES")
+        Dim history As New List(Of Object())
+        Dim rankHistory As New List(Of Object())
+        Dim pre As String = Nothing
+        ReDim frq(9)
+        For Each draw As Numbers3DataSet.Numbers3Row In draws
+            Dim num As String = draw.NUMBER
+            'この回より前の抽選だけで作った順位で、各桁の順位を調べます
+            Dim before() As Integer = RankDigits(frq)
+            Dim letters As New List(Of String)
+            Dim groups(12) As Object
+            groups(0) = draw.TIMES
+            groups(1) = num
+            For Each d As Integer In Digits(num)
+                Dim r As Integer = Array.IndexOf(before, d)
+                letters.Add(Chr(Asc("A") + r))
+                groups(3 + r) = CInt(groups(3 + r)) + 1
+            Next
+            groups(2) = String.Join("-", letters)
+            rankHistory.Add(groups)
+            history.Add(New Object() {draw.TIMES, num, Digits(num).Sum(), OddEvenText(num), ana.dou_num(num), _
+                                      If(pre Is Nothing, Nothing, CObj(ana.Dou_2numbers(pre, num)))})
+            For Each d As Integer In Digits(num)
+                frq(d) += 1
+            Next
+            pre = num
+        Next
+        rank = RankDigits(frq)
+
+        DataGridView5.Rows.Clear()
+        DataGridView8.Rows.Clear()
+        For i As Integer = draws.Length - 1 To 0 Step -1
+            DataGridView5.Rows.Add(history(i))
+            DataGridView8.Rows.Add(rankHistory(i))
+        Next
+
+        DataGridView13.Rows.Clear()
+        Dim total As Integer = frq.Sum()
+        For r As Integer = 0 To 9
+            Dim d As Integer = rank(r)
+            Dim i As Integer = DataGridView13.Rows.Add(d, frq(d), Format(If(total = 0, 0, frq(d) * 100 / total), "0.0"))
+            DataGridView13.Rows(i).HeaderCell.Value = Chr(Asc("A") + r).ToString()
+        Next
+
+        If draws.Length = 0 Then
+            ToolStripTextBox3.Text = ""
+            ToolStripLabel5.Text = ""
+        Else
+            Dim newest As Numbers3DataSet.Numbers3Row = CType(draws(draws.Length - 1), Numbers3DataSet.Numbers3Row)
+            ToolStripTextBox3.Text = newest.TIMES.ToString()
+            ToolStripLabel5.Text = newest._DATE.ToString("yyyy/MM/dd")
+        End If
+    End Sub
+
+    '最新抽選回の欄にある抽選回を探します。数字でないか登録されていなければ、そう知らせて Nothing を返します
+    Private Function FindDraw() As Numbers3DataSet.Numbers3Row
+        If Not ana.Check_Num(ToolStripTextBox3.Text) Then
+            MessageBox.Show("抽選回を数字で入力してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return Nothing
+        End If
+        Dim draw As Numbers3DataSet.Numbers3Row = Me.Numbers3DataSet.Numbers3.FindByTIMES(CInt(ToolStripTextBox3.Text))
+        If draw Is Nothing Then
+            MessageBox.Show("第" & ToolStripTextBox3.Text & "回の抽選結果は登録されていません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+        Return draw
+    End Function
+
+    '検索: 最新抽選回の欄の回を履歴で選び、その日付を表示します
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Dim draw As Numbers3DataSet.Numbers3Row = FindDraw()
+        If draw Is Nothing Then Return
+        For Each row As DataGridViewRow In DataGridView5.Rows
+            If CInt(row.Cells(0).Value) = draw.TIMES Then
+                DataGridView5.CurrentCell = row.Cells(0)
+                Exit For
+            End If
+        Next
+        ToolStripLabel5.Text = draw._DATE.ToString("yyyy/MM/dd")
     End Sub
 End Class
