@@ -142,11 +142,15 @@ Public Class N3Main
     '全抽選の数字 0-9 の出現回数 (Frq) と、出現回数順の数字 (順位 0=A … 9=J)
     Private frq(9) As Integer
     Private rank() As Integer = RankDigits(frq)
+    '最新の抽選数字 (抽選結果が無ければ Nothing)
+    Private newest As String
 
     Private Sub N3Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'データベースから抽選結果を読み込みます
         Me.Numbers3TableAdapter.Fill(Me.Numbers3DataSet.Numbers3)
         ShowDraws()
+        RadioButton19.Checked = True
+        RadioButton4.Checked = True
     End Sub
 
     '数字の文字列を各桁の数に分けます
@@ -195,6 +199,7 @@ Public Class N3Main
             pre = num
         Next
         rank = RankDigits(frq)
+        newest = pre
 
         DataGridView5.Rows.Clear()
         DataGridView8.Rows.Clear()
@@ -245,5 +250,79 @@ Public Class N3Main
             End If
         Next
         ToolStripLabel5.Text = draw._DATE.ToString("yyyy/MM/dd")
+    End Sub
+
+    '軸数字 (None は条件なし) と数字組の条件に合うかを調べます
+    Private Function FitsConditions(ByVal num As String) As Boolean
+        Dim axis As RadioButton = GroupBox4.Controls.OfType(Of RadioButton)().FirstOrDefault(Function(b) b.Checked)
+        If axis IsNot Nothing AndAlso axis IsNot RadioButton19 _
+            AndAlso Not Digits(num).Contains(CInt(Char.GetNumericValue(axis.Text, 0))) Then
+            Return False
+        End If
+        If RadioButton1.Checked Then Return ana.dou_num(num) = 0
+        If RadioButton2.Checked Then Return ana.dou_num(num) >= 2
+        Return True
+    End Function
+
+    '数字 0-9 を、出現回数 + 1 の重みで一つ選びます
+    Private Function WeightedDigit() As Integer
+        Dim x As Single = Rnd() * (frq.Sum() + 10)
+        For d As Integer = 0 To 8
+            x -= frq(d) + 1
+            If x < 0 Then Return d
+        Next
+        Return 9
+    End Function
+
+    '予想: 選出数だけ、条件に合い、ボックスが重ならない数字を選びます
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If Not ana.Check_Num(TextBox1.Text) OrElse Val(TextBox1.Text) < 1 Then
+            MessageBox.Show("選出数に 1 以上の数を入力してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
+        End If
+        '条件に合うボックス (全部で 220) の数より多くは選べません
+        Dim boxes As Integer = Enumerable.Range(0, 1000).Select(Function(i) i.ToString("000")) _
+            .Count(Function(n) n = ana.sort_num(n) AndAlso FitsConditions(n))
+        Dim count As Integer = CInt(Math.Min(Val(TextBox1.Text), boxes))
+        Dim picked As New List(Of String)
+        Randomize()
+        Do While picked.Count < count
+            Dim number() As Integer = {WeightedDigit(), WeightedDigit(), WeightedDigit()}
+            ana.Shuffle_Numbers(number)
+            Dim num As String = String.Join("", number)
+            If FitsConditions(num) AndAlso Not picked.Any(Function(p) ana.Compare_Box(p, num)) Then
+                picked.Add(num)
+            End If
+        Loop
+
+        DataGridView6.Rows.Clear()
+        For Each num As String In picked
+            Dim d() As Integer = Digits(num)
+            DataGridView6.Rows.Add(Nothing, d(0), d(1), d(2), d.Sum(), OddEvenText(num), ana.dou_num(num), _
+                                   If(newest Is Nothing, Nothing, CObj(ana.Dou_2numbers(newest, num))), _
+                                   d.Sum(Function(x) Array.IndexOf(rank, x)))
+        Next
+    End Sub
+
+    '当選チェック: 予想数字を、最新抽選回の欄の回の当選数字と比べます
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If DataGridView6.Rows.Count = 0 Then
+            MessageBox.Show("予想数字がありません。先に予想(E)してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
+        End If
+        Dim draw As Numbers3DataSet.Numbers3Row = FindDraw()
+        If draw Is Nothing Then Return
+        For Each row As DataGridViewRow In DataGridView6.Rows
+            Dim num As String = String.Concat(row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value)
+            If ana.SameRank_Numbers(num, draw.NUMBER) = 3 Then
+                row.Cells(0).Value = "ST"
+            ElseIf ana.Compare_Box(num, draw.NUMBER) Then
+                row.Cells(0).Value = "BOX"
+            ElseIf num.Substring(1) = draw.NUMBER.Substring(1) Then
+                row.Cells(0).Value = "ミニ"
+            Else
+                row.Cells(0).Value = "－"
+            End If
+        Next
     End Sub
 End Class
