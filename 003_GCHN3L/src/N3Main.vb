@@ -325,4 +325,80 @@ Public Class N3Main
             End If
         Next
     End Sub
+
+    'ネットダウンロード: 設定の URL から抽選結果 (一行一回: 抽選回,日付,数字[,賞の口数と金額…]) を読み、新しい回を登録します
+    Private Sub ネットダウンロードToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネットダウンロードToolStripMenuItem.Click
+        Dim text As String
+        Try
+            Using client As New System.Net.WebClient
+                client.Encoding = System.Text.Encoding.UTF8
+                text = client.DownloadString(My.Settings.ResultURL)
+            End Using
+        Catch ex As Exception
+            MessageBox.Show("抽選結果をダウンロードできませんでした。" & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
+
+        Dim table As Numbers3DataSet.Numbers3DataTable = Me.Numbers3DataSet.Numbers3
+        Dim added As Integer = 0
+        For Each line As String In text.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
+            Dim f() As String = line.Split(","c)
+            '見出しや空行は抽選回か数字が合わないので飛ばします。登録済みの回も飛ばします
+            If f.Length < 3 OrElse Not ana.Check_Num(f(0)) OrElse Not ana.Check_3Num(f(2)) Then Continue For
+            If table.FindByTIMES(CInt(f(0))) IsNot Nothing Then Continue For
+            Dim d() As Integer = Digits(f(2))
+            Dim row As Numbers3DataSet.Numbers3Row = table.NewNumbers3Row()
+            row.TIMES = CInt(f(0))
+            row._DATE = Date.ParseExact(f(1), "yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture)
+            row.NUMBER = f(2)
+            row.NUM1 = d(0)
+            row.NUM2 = d(1)
+            row.NUM3 = d(2)
+            row.SUM = d.Sum()
+            row.ODD = ana.Odd_Even(f(2))
+            '賞の口数と金額 (Snum … Mmoney) は行にあるものだけ入れ、無いものは Null のままです
+            For i As Integer = 3 To Math.Min(f.Length, 15) - 1
+                If f(i) <> "" Then row(table.SnumColumn.Ordinal + i - 3) = CInt(f(i))
+            Next
+            table.AddNumbers3Row(row)
+            added += 1
+        Next
+        Me.Numbers3TableAdapter.Update(table)
+        ShowDraws()
+        MessageBox.Show(added & " 回分の抽選結果を登録しました。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    '設定: 抽選結果をダウンロードする URL を変えて保存します
+    Private Sub 設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 設定ToolStripMenuItem.Click
+        Dim url As String = InputBox("抽選結果をダウンロードする URL", "設定", My.Settings.ResultURL)
+        If url <> "" Then
+            My.Settings.ResultURL = url
+            My.Settings.Save()
+        End If
+    End Sub
+
+    Private Sub TSMI_END_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_END.Click
+        Me.Close()
+    End Sub
+
+    'Web ページを開きます。開けなければそう知らせます
+    Private Sub OpenPage(ByVal url As String)
+        Try
+            Process.Start(url)
+        Catch ex As Exception
+            MessageBox.Show(url & " を開けませんでした。" & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ヘルプToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプToolStripMenuItem.Click
+        OpenPage(My.Settings.HelpURL)
+    End Sub
+
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
+        OpenPage(My.Settings.SiteURL)
+    End Sub
+
+    Private Sub バージョン情報ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem1.Click
+        MessageBox.Show(My.Application.Info.Title & " バージョン " & My.Application.Info.Version.ToString(), "バージョン情報", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
 End Class

@@ -53,6 +53,36 @@ Namespace My
                 Return CType(Me("Numbers3ConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/numbers3.csv")>  _
+        Public Property ResultURL() As String
+            Get
+                Return CType(Me("ResultURL"),String)
+            End Get
+            Set
+                Me("ResultURL") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/help.html")>  _
+        Public ReadOnly Property HelpURL() As String
+            Get
+                Return CType(Me("HelpURL"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8080/")>  _
+        Public ReadOnly Property SiteURL() As String
+            Get
+                Return CType(Me("SiteURL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
