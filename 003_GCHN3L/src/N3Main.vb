@@ -178,22 +178,23 @@ Public Class N3Main
         ReDim frq(9)
         For Each draw As Numbers3DataSet.Numbers3Row In draws
             Dim num As String = draw.NUMBER
+            Dim digit() As Integer = Digits(num)
             'この回より前の抽選だけで作った順位で、各桁の順位を調べます
             Dim before() As Integer = RankDigits(frq)
             Dim letters As New List(Of String)
             Dim groups(12) As Object
             groups(0) = draw.TIMES
             groups(1) = num
-            For Each d As Integer In Digits(num)
+            For Each d As Integer In digit
                 Dim r As Integer = Array.IndexOf(before, d)
                 letters.Add(Chr(Asc("A") + r))
                 groups(3 + r) = CInt(groups(3 + r)) + 1
             Next
             groups(2) = String.Join("-", letters)
             rankHistory.Add(groups)
-            history.Add(New Object() {draw.TIMES, num, Digits(num).Sum(), OddEvenText(num), ana.dou_num(num), _
+            history.Add(New Object() {draw.TIMES, num, digit.Sum(), OddEvenText(num), ana.dou_num(num), _
                                       If(pre Is Nothing, Nothing, CObj(ana.Dou_2numbers(pre, num)))})
-            For Each d As Integer In Digits(num)
+            For Each d As Integer In digit
                 frq(d) += 1
             Next
             pre = num
@@ -220,9 +221,9 @@ Public Class N3Main
             ToolStripTextBox3.Text = ""
             ToolStripLabel5.Text = ""
         Else
-            Dim newest As Numbers3DataSet.Numbers3Row = CType(draws(draws.Length - 1), Numbers3DataSet.Numbers3Row)
-            ToolStripTextBox3.Text = newest.TIMES.ToString()
-            ToolStripLabel5.Text = newest._DATE.ToString("yyyy/MM/dd")
+            Dim latest As Numbers3DataSet.Numbers3Row = CType(draws(draws.Length - 1), Numbers3DataSet.Numbers3Row)
+            ToolStripTextBox3.Text = latest.TIMES.ToString()
+            ToolStripLabel5.Text = latest._DATE.ToString("yyyy/MM/dd")
         End If
     End Sub
 
