@@ -68,6 +68,8 @@ Public Class HistoryTests
         NewDataDirectory()
         SaveDraws("112", "129", "345")
         Using form As N3Main = OpenMain()
+            '最新抽選回の欄と中の TextBox にデザイナーの幅があること (打ち込んだ数字が見える)
+            Assert.Equal({60, 60}, {form.ToolStripTextBox3.Width, form.ToolStripTextBox3.TextBox.Width})
             form.ToolStripTextBox3.Text = "100"
             Assert.Equal(0, CloseDialogs(Sub() form.ToolStripButton1.PerformClick()))
             Assert.Equal("100", form.DataGridView5.SelectedRows(0).Cells(0).Value.ToString())

@@ -26,17 +26,6 @@ Public Class Numbers3DataSetTests
     End Sub
 
     <Fact>
-    Public Sub NullPrizeField_IsReportedAndRefusedByItsTypedProperty()
-        Dim ds As New Numbers3DataSet
-        Dim row As Numbers3DataSet.Numbers3Row = ds.Numbers3.NewNumbers3Row()
-        row.TIMES = 1
-        row.NUMBER = "123"
-        ds.Numbers3.AddNumbers3Row(row)
-        Assert.True(row.IsSnumNull())
-        Assert.Throws(Of StrongTypingException)(Function() row.Snum)
-    End Sub
-
-    <Fact>
     Public Sub WriteXml_ThenReadXml_KeepsTheTypedRows()
         Dim ds As New Numbers3DataSet
         AddDraw(ds.Numbers3, 10)

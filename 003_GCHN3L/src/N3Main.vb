@@ -148,6 +148,8 @@ Public Class N3Main
     Private Sub N3Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'データベースから抽選結果を読み込みます
         Me.Numbers3TableAdapter.Fill(Me.Numbers3DataSet.Numbers3)
+        'Mono の ToolStrip は ToolStripTextBox を中の文字の幅 (空なら 0) に並べるので、デザイナーの幅 60 を最小にします
+        ToolStripTextBox3.TextBox.MinimumSize = New Size(60, 0)
         ShowDraws()
         RadioButton19.Checked = True
         RadioButton4.Checked = True
