@@ -1,6 +1,6 @@
 Public Class Analynum
     'timeGetTime は DLL から提供される関数呼び出しを宣言します
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 
     Function sort_num(ByVal num As String) As String
         '数字を小さい順にならべかえます
