@@ -73,7 +73,7 @@ Public Class Analynum
         For a = 1 To 3
             For c = 1 To 3
                 a2 = Mid(pre, a, 1)
-                If a2 = CDbl(Mid(num, c, 1)) Then
+                If a2 = Mid(num, c, 1) Then
                     flag(a2) += 1
                 End If
             Next
@@ -148,36 +148,27 @@ Public Class Analynum
     End Function
 
     Public Function Check_Num(ByVal number As String) As Boolean
-        Dim targetText As String = number
-        Dim ret As Boolean
         '正規表現のパターンを指定し、RegexオブジェクトのMatchメソッドで調べる
         Dim p As String = "^[0-9]+$"
 
-        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(targetText)
-        ret = m.Success
-        Return ret
+        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(number)
+        Return m.Success
     End Function
 
     Public Function Check_3Num(ByVal number As String) As Boolean
-        Dim targetText As String = number
-        Dim ret As Boolean
         '正規表現のパターンを指定し、RegexオブジェクトのMatchメソッドで調べる
         Dim p As String = "^[0-9]{3}$"
 
-        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(targetText)
-        ret = m.Success
-        Return ret
+        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(number)
+        Return m.Success
     End Function
 
     Public Function Check_miniNum(ByVal number As String) As Boolean
         'mini用
-        Dim targetText As String = number
-        Dim ret As Boolean
         '正規表現のパターンを指定し、RegexオブジェクトのMatchメソッドで調べる
         Dim p As String = "^[0-9]{2}$"
 
-        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(targetText)
-        ret = m.Success
-        Return ret
+        Dim m As System.Text.RegularExpressions.Match = New System.Text.RegularExpressions.Regex(p).Match(number)
+        Return m.Success
     End Function
 End Class
