@@ -114,9 +114,9 @@ Partial Class N3Main
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSplitButton1 = New System.Windows.Forms.ToolStripSplitButton
         Me.ヘルプToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.バージョン情報ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AiMiSサイトToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
-        Me.バージョン情報ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.バージョン情報ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DataGridView8 = New System.Windows.Forms.DataGridView
         Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -661,7 +661,7 @@ Partial Class N3Main
         'ToolStripSplitButton1
         '
         Me.ToolStripSplitButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ヘルプToolStripMenuItem, Me.バージョン情報ToolStripMenuItem, Me.ToolStripSeparator4, Me.バージョン情報ToolStripMenuItem1})
+        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ヘルプToolStripMenuItem, Me.AiMiSサイトToolStripMenuItem, Me.ToolStripSeparator4, Me.バージョン情報ToolStripMenuItem})
         Me.ToolStripSplitButton1.Image = CType(resources.GetObject("ToolStripSplitButton1.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton1.Name = "ToolStripSplitButton1"
@@ -674,22 +674,22 @@ Partial Class N3Main
         Me.ヘルプToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.ヘルプToolStripMenuItem.Text = "GCHN３のWebヘルプ"
         '
-        'バージョン情報ToolStripMenuItem
+        'AiMiSサイトToolStripMenuItem
         '
-        Me.バージョン情報ToolStripMenuItem.Name = "バージョン情報ToolStripMenuItem"
-        Me.バージョン情報ToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.バージョン情報ToolStripMenuItem.Text = "AiMiSサイト"
+        Me.AiMiSサイトToolStripMenuItem.Name = "AiMiSサイトToolStripMenuItem"
+        Me.AiMiSサイトToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.AiMiSサイトToolStripMenuItem.Text = "AiMiSサイト"
         '
         'ToolStripSeparator4
         '
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(167, 6)
         '
-        'バージョン情報ToolStripMenuItem1
+        'バージョン情報ToolStripMenuItem
         '
-        Me.バージョン情報ToolStripMenuItem1.Name = "バージョン情報ToolStripMenuItem1"
-        Me.バージョン情報ToolStripMenuItem1.Size = New System.Drawing.Size(170, 22)
-        Me.バージョン情報ToolStripMenuItem1.Text = "バージョン情報"
+        Me.バージョン情報ToolStripMenuItem.Name = "バージョン情報ToolStripMenuItem"
+        Me.バージョン情報ToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.バージョン情報ToolStripMenuItem.Text = "バージョン情報"
         '
         'DataGridView8
         '

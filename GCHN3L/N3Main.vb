@@ -60,9 +60,9 @@ Public Class N3Main
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ヘルプToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents バージョン情報ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AiMiSサイトToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents バージョン情報ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents バージョン情報ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataGridView8 As System.Windows.Forms.DataGridView
     Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -397,11 +397,11 @@ Public Class N3Main
         OpenPage(My.Settings.HelpURL)
     End Sub
 
-    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
+    Private Sub AiMiSサイトToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AiMiSサイトToolStripMenuItem.Click
         OpenPage(My.Settings.SiteURL)
     End Sub
 
-    Private Sub バージョン情報ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem1.Click
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
         MessageBox.Show(My.Application.Info.Title & " バージョン " & My.Application.Info.Version.ToString(), "バージョン情報", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class
