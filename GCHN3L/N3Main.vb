@@ -359,9 +359,9 @@ Public Class N3Main
             row.NUM3 = d(2)
             row.SUM = d.Sum()
             row.ODD = ana.Odd_Even(f(2))
-            '賞の口数と金額 (Snum … Mmoney) は行にあるものだけ入れ、無いものは Null のままです
-            For i As Integer = 3 To Math.Min(f.Length, 15) - 1
-                If f(i) <> "" Then row(table.SnumColumn.Ordinal + i - 3) = CInt(f(i))
+            '賞の口数と金額 (Snum … Mmoney) は行にあるものだけ入れ、無いものは Null のまま、Mmoney より後の欄は読みません
+            For i As Integer = 0 To Math.Min(f.Length - 3, table.Columns.Count - table.SnumColumn.Ordinal) - 1
+                If f(3 + i) <> "" Then row(table.SnumColumn.Ordinal + i) = CInt(f(3 + i))
             Next
             table.AddNumbers3Row(row)
             added += 1
